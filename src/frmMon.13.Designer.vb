@@ -1,0 +1,4 @@
+Partial Class frmMon
+    Inherits System.Windows.Forms.Form
+
+End Class
