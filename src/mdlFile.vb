@@ -37,7 +37,7 @@ Module mdlFile
 
             ' The header has three fields: the save time as year, then month.day.hour.minute
             ' without zero padding; the file text; and the type marker that LoadPref checks.
-            WriteLine(1, Year(Now) & " " & Month(Now) & "." & Day(Now) & "." & Hour(Now) & "." & Minute(Now), frmMon.FileText.Text, "M_TOLINE Ethernetサポートツール設定ファイル")
+            WriteLine(1, Year(Now) & " " & Month(Now) & "." & DateAndTime.Day(Now) & "." & Hour(Now) & "." & Minute(Now), frmMon.FileText.Text, "M_TOLINE Ethernetサポートツール設定ファイル")
             ' Every record has four fields (value, name, description, index), and LoadPref depends
             ' on that.
             WriteLine(1, frmMon.Left, "PosX", "画面現在位置Xの保存", 0)
@@ -351,7 +351,7 @@ loadcate:
         ' The file must already exist, because its attribute is checked first. File number 1 must
         ' not be in use by another open file.
         FileOpen(1, fln, OpenMode.Output)
-        WriteLine(1, Year(Now) & " " & Month(Now) & "." & Day(Now) & "." & Hour(Now) & "." & Minute(Now), frmMon.FileText.Text, "TOLINE Ethernetサポートツール USB com ファイル保存")
+        WriteLine(1, Year(Now) & " " & Month(Now) & "." & DateAndTime.Day(Now) & "." & Hour(Now) & "." & Minute(Now), frmMon.FileText.Text, "TOLINE Ethernetサポートツール USB com ファイル保存")
         WriteLine(1, ComPortNum, "ComPortNum", "サポートツール通信COMポートNo.", 0)
 
 comsave:
