@@ -286,8 +286,8 @@ Module mdlCom
     End Function
 
     ''' <summary>
-    ''' The checksum is the character-code sum modulo 256 as two hex digits, appended to ual as well
-    ''' as returned. "AB" sums to 131 and gives "83"; a sum of 300 wraps to 44, "2C".
+    ''' The checksum is the character-code sum modulo 256 as two hex digits; the caller appends it.
+    ''' "AB" sums to 131 and gives "83"; a sum of 300 wraps to 44, "2C".
     ''' </summary>
     Private Function UaSumCHK(ByRef ual As String) As String
         Dim length, cccw As Short, d, ikuta As Object
@@ -305,8 +305,7 @@ Module mdlCom
         ikuta = ikuta - d * 16
         d = Hex(d)
         ikuta = Hex(ikuta)
-        ual = ual & d & ikuta
-        UaSumCHK = ual
+        UaSumCHK = d & ikuta
     End Function
 
     ''' <summary>

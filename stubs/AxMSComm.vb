@@ -33,7 +33,7 @@ Namespace Global.AxMSCommLib
             Set(ByVal Value As Boolean)
                 If Value = (Port IsNot Nothing) Then Exit Property
                 If Value Then
-                    Dim PortFile As String = Path.Combine(System.Windows.Forms.Application.StartupPath, "COM" & CommPort)
+                    Dim PortFile As String = Path.Combine(Path.GetDirectoryName(GetType(AxMSComm).Assembly.Location), "COM" & CommPort)
                     If Not File.Exists(PortFile) Then Throw New IOException("COM" & CommPort & " is not available")
                     Port = New FileStream(PortFile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
                     Context = If(SynchronizationContext.Current, New SynchronizationContext)
@@ -97,6 +97,11 @@ Namespace Global.AxMSCommLib
                 _CommEvent = comEvReceive
                 RaiseEvent OnComm(Me, EventArgs.Empty)
             End If
+        End Sub
+
+        Protected Overrides Sub Dispose(ByVal Disposing As Boolean)
+            If Disposing AndAlso Port IsNot Nothing Then PortOpen = False
+            MyBase.Dispose(Disposing)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -10,10 +10,10 @@
 Imports System.IO
 Imports System.Text
 
-Module UnitSim
+Public Module UnitSim
 
     Private ReadOnly Latin1 As Encoding = Encoding.GetEncoding(28591)
-    Private ReadOnly Memory As New Dictionary(Of String, Integer())
+    Public ReadOnly Memory As New Dictionary(Of String, Integer())
 
     Sub Main(ByVal Args As String())
         Using Line As New FileStream(Args(0), FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
@@ -41,7 +41,7 @@ Module UnitSim
         End Using
     End Sub
 
-    Private Function Sum(ByVal Text As String) As String
+    Public Function Sum(ByVal Text As String) As String
         Dim Total As Integer = 0
         For Each Character As Char In Text
             Total += AscW(Character)
@@ -49,7 +49,7 @@ Module UnitSim
         Return (Total Mod 256).ToString("X2")
     End Function
 
-    Private Function Words(ByVal Bank As String) As Integer()
+    Public Function Words(ByVal Bank As String) As Integer()
         If Not Memory.ContainsKey(Bank) Then Memory(Bank) = New Integer(4095) {}
         Return Memory(Bank)
     End Function

@@ -16,7 +16,7 @@ Public Module WmiGetObject
         ''' <summary>Every query lists the serial ports.</summary>
         Public Function ExecQuery(ByVal Query As String) As Collection
             ExecQuery = New Collection
-            For Each PortFile As String In Directory.GetFiles(System.Windows.Forms.Application.StartupPath, "COM*")
+            For Each PortFile As String In Directory.GetFiles(Path.GetDirectoryName(GetType(WmiService).Assembly.Location), "COM*")
                 Dim Number As String = Path.GetFileName(PortFile).Substring(3)
                 If Number <> "" AndAlso Number.Length <= 2 AndAlso IsNumeric(Number) Then ExecQuery.Add(New WmiSerialPort(CShort(Number)))
             Next

@@ -1,0 +1,168 @@
+' Test helpers: the program's own start steps on one UI thread, a pty pair whose far end the unit
+' stand-in answers (or a test's own answer), Main's pump, and dialogs closed by the test.
+Imports System.IO
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Module TestUnit
+
+    Public ReadOnly ProgramDir As String = Path.GetDirectoryName(GetType(ELTELIX.mdlMain).Assembly.Location)
+    ''' <summary>Answers a frame from the tool; Nothing means no answer. Default: the unit stand-in.</summary>
+    Public UnitAnswer As Func(Of String, String)
+    Public ReadOnly Frames As New List(Of String)
+    Private UiThread As Thread
+
+    ''' <summary>The program's main window, as its modules reach it.</summary>
+    Friend ReadOnly Property Mon As frmMon
+        Get
+            Return DefaultForms.frmMon
+        End Get
+    End Property
+
+    ''' <summary>The program's My.Forms, which holds the default form instances its code uses.</summary>
+    Private ReadOnly Property DefaultForms As Object
+        Get
+            Return GetType(frmMon).Assembly.GetType("ELTELIX.My.MyProject").GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        End Get
+    End Property
+    Private ReadOnly Jobs As New System.Collections.Concurrent.BlockingCollection(Of Action)
+    Private Socat As Process
+    Private Line As FileStream
+
+    ''' <summary>Runs a test body on the one UI thread, after Main's start steps.</summary>
+    Public Sub OnUi(ByVal Body As Action)
+        If UiThread Is Nothing Then
+            UiThread = New Thread(Sub()
+                                      For Each Job As Action In Jobs.GetConsumingEnumerable()
+                                          Job()
+                                      Next
+                                  End Sub)
+            UiThread.SetApartmentState(ApartmentState.STA)
+            UiThread.IsBackground = True
+            UiThread.Start()
+        End If
+        Dim Failure As Exception = Nothing
+        Dim Done As New ManualResetEventSlim
+        Jobs.Add(Sub()
+                     Try
+                         StartProgram()
+                         Body()
+                     Catch ex As Exception
+                         Failure = ex
+                     Finally
+                         Done.Set()
+                     End Try
+                 End Sub)
+        Done.Wait()
+        If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
+    End Sub
+
+    ''' <summary>Main's steps up to its loop: a fresh main window on the shipped settings files.</summary>
+    Private Sub StartProgram()
+        UnitAnswer = AddressOf UnitSim.Answer
+        SyncLock Frames
+            Frames.Clear()
+        End SyncLock
+        UnitSim.Memory.Clear()
+        Mon.CloseComPort()
+        DefaultForms.frmMon = Nothing
+        UaTRXFlg = 0 : UaPRTmd = 0 : RcvStep = 0 : OflMode = 0 : ToLnDSPmode = 0 : ToLnDSPno = 0
+        TolComCfl = 0 : TolUaRXTmCo = 0 : TolUaRXTmO = 0 : TolUaRXErFl = 0 : ToLnPalChgFl = 0
+        Array.Clear(UaTXrq, 0, UaTXrq.Length)
+        UaTXrq(0) = 16
+        ComPortNum = 1
+        Mon.tmrRcvTimeout.Interval = 1000
+        UaTXAddDtcTB = New Object() {"", "03A000850001", "042501000002", "052501050002", "062A001A0003", "000400920000", "009601000000", "019601000000", "029600010000", "000400010000", "000600100000", "001600800000", "000000000000", "000000000000", "000000000000", "029C01000C", "00000004F1", "00040092FC", "00960100FD", "01960100FE", "0296000604", "03A000850E", "04250100F9", "05250105FF", "062A001A18"}
+        LoadPref(ProgramDir & PrefFile)
+        LoadCom(ProgramDir & ComFile)
+        Mon.Show()
+        Mon.FileText.Text = ProgramDir & PrefFile
+        PrDtCoCHK()
+    End Sub
+
+    ''' <summary>Links COM1 in the program's folder to a tty whose far end answers like the unit.</summary>
+    Public Sub LinkUnit()
+        If Socat Is Nothing Then
+            Dim UnitEnd As String = Path.Combine(Path.GetTempPath(), "ELTELIX-UNIT1")
+            Socat = Process.Start("socat", "pty,raw,echo=0,link=" & ProgramDir & "/COM1 pty,raw,echo=0,link=" & UnitEnd)
+            Dim Waited As Integer = 0
+            Do Until File.Exists(UnitEnd) And File.Exists(ProgramDir & "/COM1") Or Waited > 100
+                Thread.Sleep(50) : Waited += 1
+            Loop
+            Line = New FileStream(UnitEnd, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
+            Dim Reader As New Thread(AddressOf AnswerFrames)
+            Reader.IsBackground = True
+            Reader.Start()
+        End If
+        Mon.ComConn()
+    End Sub
+
+    Private Sub AnswerFrames()
+        Dim Pending As String = ""
+        Dim Buffer(4095) As Byte
+        Do
+            Dim Count As Integer = Line.Read(Buffer, 0, Buffer.Length)
+            Pending &= System.Text.Encoding.GetEncoding(28591).GetString(Buffer, 0, Count)
+            Dim LineEnd As Integer = Pending.IndexOf(vbCrLf)
+            Do While LineEnd >= 0
+                Dim Frame As String = Pending.Substring(0, LineEnd)
+                Pending = Pending.Substring(LineEnd + 2)
+                SyncLock Frames
+                    Frames.Add(Frame)
+                End SyncLock
+                Dim Reply As String = UnitAnswer(Frame)
+                If Reply IsNot Nothing Then
+                    Dim Bytes() As Byte = System.Text.Encoding.GetEncoding(28591).GetBytes(Reply & vbCrLf)
+                    Line.Write(Bytes, 0, Bytes.Length)
+                    Line.Flush()
+                End If
+                LineEnd = Pending.IndexOf(vbCrLf)
+            Loop
+        Loop
+    End Sub
+
+    ''' <summary>Main's loop (DoEvents and DoCom) until Done holds; False after Seconds.</summary>
+    Public Function Pump(ByVal Done As Func(Of Boolean), Optional ByVal Seconds As Integer = 10) As Boolean
+        Dim Limit As Date = Now.AddSeconds(Seconds)
+        Do Until Done()
+            If Now > Limit Then Return False
+            Application.DoEvents()
+            DoCom()
+            Thread.Sleep(1)
+        Loop
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Runs Act; each modal window it opens (message box, dialog) is handed to OnDialog and then
+    ''' closed. Returns the titles and texts seen in them.
+    ''' </summary>
+    Public Function WithDialogs(ByVal Act As Action, Optional ByVal OnDialog As Action(Of Form) = Nothing) As String
+        Dim Seen As String = ""
+        Dim Closer As New System.Windows.Forms.Timer With {.Interval = 300}
+        AddHandler Closer.Tick, Sub()
+                                    For Each Dialog As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                        If Dialog.Modal And Dialog.Visible Then
+                                            Seen &= Dialog.Name & "|" & Dialog.Text & "|" & Texts(Dialog) & vbLf
+                                            If OnDialog IsNot Nothing Then OnDialog(Dialog)
+                                            If Not Dialog.IsDisposed Then Dialog.Close()
+                                        End If
+                                    Next
+                                End Sub
+        Closer.Start()
+        Try
+            Act()
+        Finally
+            Closer.Stop()
+        End Try
+        Return Seen
+    End Function
+
+    Private Function Texts(ByVal Parent As Control) As String
+        Texts = ""
+        For Each Child As Control In Parent.Controls
+            Texts &= Child.Text & " " & Texts(Child)
+        Next
+    End Function
+End Module
