@@ -86,9 +86,8 @@ Module mdlCom
                         frmAlmDisp.ShowDialog()
                     Else
                         ' This resends the saved frame unchanged; the request stays at the head of
-                        ' the queue.
+                        ' the queue and UaPRTmd stays 1, so its reply is waited on.
                         RcvStep = 0
-                        UaPRTmd = 0
                         frmMon.Com1.Output = UaTXbuf
                         frmMon.tmrRcvTimeout.Enabled = True
                     End If

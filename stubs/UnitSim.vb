@@ -27,8 +27,11 @@ Public Module UnitSim
                 Dim Text As String = Pending.ToString()
                 Dim LineEnd As Integer = Text.IndexOf(vbCrLf, StringComparison.Ordinal)
                 Do While LineEnd >= 0
+                    Console.WriteLine("got " & Text.Substring(0, LineEnd).Replace(ChrW(27), "<ESC>"))
                     Dim Reply As String = Answer(Text.Substring(0, LineEnd))
-                    If Reply IsNot Nothing Then
+                    If Reply Is Nothing Then
+                        Console.WriteLine("no answer")
+                    Else
                         Dim Bytes As Byte() = Latin1.GetBytes(Reply & vbCrLf)
                         Line.Write(Bytes, 0, Bytes.Length)
                         Line.Flush()
@@ -56,7 +59,6 @@ Public Module UnitSim
 
     ''' <summary>The reply to one frame (without its line end), or Nothing for none.</summary>
     Public Function Answer(ByVal Frame As String) As String
-        Console.WriteLine("got " & Frame.Replace(ChrW(27), "<ESC>"))
         If Frame.Length < 12 OrElse Frame(0) <> ChrW(27) Then Return Nothing
         Dim Bank As String = Frame.Substring(2, 2)
         Dim Start As Integer = Convert.ToInt32(Frame.Substring(4, 3), 16) \ 16
@@ -71,10 +73,7 @@ Public Module UnitSim
                 Return Reply.ToString() & Sum(Reply.ToString())
             Case "W"c
                 Dim Body As String = Frame.Substring(0, Frame.Length - 2)
-                If Frame.Length < 16 OrElse Sum(Body) <> Frame.Substring(Frame.Length - 2) Then
-                    Console.WriteLine("bad sum, no answer")
-                    Return Nothing
-                End If
+                If Frame.Length < 16 OrElse Sum(Body) <> Frame.Substring(Frame.Length - 2) Then Return Nothing
                 For i As Integer = 0 To (Body.Length - 14) \ 4 - 1
                     Store((Start + i) Mod Store.Length) = Convert.ToInt32(Body.Substring(14 + i * 4, 4), 16)
                 Next

@@ -85,7 +85,10 @@ Public Module TestUnit
     Public Sub LinkUnit()
         If Socat Is Nothing Then
             Dim UnitEnd As String = Path.Combine(Path.GetTempPath(), "ELTELIX-UNIT1")
-            Socat = Process.Start("socat", "pty,raw,echo=0,link=" & ProgramDir & "/COM1 pty,raw,echo=0,link=" & UnitEnd)
+            File.Delete(UnitEnd)
+            File.Delete(ProgramDir & "/COM1")
+            Socat = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & ProgramDir & "/COM1 pty,raw,echo=0,link=" & UnitEnd) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Socat.Kill()
             Dim Waited As Integer = 0
             Do Until File.Exists(UnitEnd) And File.Exists(ProgramDir & "/COM1") Or Waited > 100
                 Thread.Sleep(50) : Waited += 1
@@ -144,7 +147,7 @@ Public Module TestUnit
         AddHandler Closer.Tick, Sub()
                                     For Each Dialog As Form In Application.OpenForms.Cast(Of Form).ToList()
                                         If Dialog.Modal And Dialog.Visible Then
-                                            Seen &= Dialog.Name & "|" & Dialog.Text & "|" & Texts(Dialog) & vbLf
+                                            Seen &= Dialog.Name & "|" & Dialog.Text & "|" & Texts(Dialog) & Message(Dialog) & vbLf
                                             If OnDialog IsNot Nothing Then OnDialog(Dialog)
                                             If Not Dialog.IsDisposed Then Dialog.Close()
                                         End If
@@ -159,10 +162,37 @@ Public Module TestUnit
         Return Seen
     End Function
 
+    ''' <summary>A message box draws its text itself and keeps it in a field of its own.</summary>
+    Private Function Message(ByVal Dialog As Form) As String
+        Message = ""
+        For Each Field As Reflection.FieldInfo In Dialog.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.DeclaredOnly)
+            If Field.FieldType Is GetType(String) Then Message &= CStr(Field.GetValue(Dialog)) & " "
+        Next
+    End Function
+
     Private Function Texts(ByVal Parent As Control) As String
         Texts = ""
         For Each Child As Control In Parent.Controls
             Texts &= Child.Text & " " & Texts(Child)
         Next
+    End Function
+End Module
+
+Public Module TestInput
+    ''' <summary>Raises a control's Click (or a scroll bar's Scroll) as a user's action would.</summary>
+    Public Sub UserClick(ByVal Target As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, New Object() {EventArgs.Empty})
+    End Sub
+
+    Public Sub UserScroll(ByVal Bar As ScrollBar, ByVal Value As Integer)
+        Bar.Value = Value
+        GetType(ScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Bar, New Object() {New ScrollEventArgs(ScrollEventType.SmallIncrement, Value)})
+    End Sub
+
+    ''' <summary>The frames the tool sent that start with Head (after ESC).</summary>
+    Public Function Sent(ByVal Head As String) As List(Of String)
+        SyncLock Frames
+            Return Frames.Where(Function(Frame) Frame.StartsWith(ChrW(27) & Head)).ToList()
+        End SyncLock
     End Function
 End Module
