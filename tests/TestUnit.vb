@@ -20,6 +20,12 @@ Public Module TestUnit
         End Get
     End Property
 
+    Friend ReadOnly Property Alph As AlphErr
+        Get
+            Return DefaultForms.AlphErr
+        End Get
+    End Property
+
     ''' <summary>The program's My.Forms, which holds the default form instances its code uses.</summary>
     Private ReadOnly Property DefaultForms As Object
         Get
@@ -41,6 +47,7 @@ Public Module TestUnit
             UiThread.SetApartmentState(ApartmentState.STA)
             UiThread.IsBackground = True
             UiThread.Start()
+            AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf DisposeForms
         End If
         Dim Failure As Exception = Nothing
         Dim Done As New ManualResetEventSlim
@@ -56,6 +63,22 @@ Public Module TestUnit
                  End Sub)
         Done.Wait()
         If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
+    End Sub
+
+    ''' <summary>
+    ''' Disposes the program's forms on the UI thread before the test domain goes, so that no
+    ''' finalizer disposes them after their fonts.
+    ''' </summary>
+    Private Sub DisposeForms(ByVal Sender As Object, ByVal e As EventArgs)
+        Dim Done As New ManualResetEventSlim
+        Jobs.Add(Sub()
+                     For Each Slot As Reflection.PropertyInfo In DefaultForms.GetType().GetProperties()
+                         If GetType(Form).IsAssignableFrom(Slot.PropertyType) Then Slot.SetValue(DefaultForms, Nothing)
+                     Next
+                     Done.Set()
+                 End Sub)
+        Done.Wait(5000)
+        If Socat IsNot Nothing Then Socat.Kill()
     End Sub
 
     ''' <summary>Main's steps up to its loop: a fresh main window on the shipped settings files.</summary>
@@ -88,7 +111,6 @@ Public Module TestUnit
             File.Delete(UnitEnd)
             File.Delete(ProgramDir & "/COM1")
             Socat = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & ProgramDir & "/COM1 pty,raw,echo=0,link=" & UnitEnd) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
-            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Socat.Kill()
             Dim Waited As Integer = 0
             Do Until File.Exists(UnitEnd) And File.Exists(ProgramDir & "/COM1") Or Waited > 100
                 Thread.Sleep(50) : Waited += 1
@@ -105,7 +127,13 @@ Public Module TestUnit
         Dim Pending As String = ""
         Dim Buffer(4095) As Byte
         Do
-            Dim Count As Integer = Line.Read(Buffer, 0, Buffer.Length)
+            Dim Count As Integer
+            Try
+                Count = Line.Read(Buffer, 0, Buffer.Length)
+            Catch ex As IOException
+                Exit Sub
+            End Try
+            If Count <= 0 Then Exit Sub
             Pending &= System.Text.Encoding.GetEncoding(28591).GetString(Buffer, 0, Count)
             Dim LineEnd As Integer = Pending.IndexOf(vbCrLf)
             Do While LineEnd >= 0
@@ -143,15 +171,20 @@ Public Module TestUnit
     ''' </summary>
     Public Function WithDialogs(ByVal Act As Action, Optional ByVal OnDialog As Action(Of Form) = Nothing) As String
         Dim Seen As String = ""
+        Dim Handled As New HashSet(Of Form)
         Dim Closer As New System.Windows.Forms.Timer With {.Interval = 300}
+        ' One dialog a tick, the newest first; a dialog opened while another is handled is
+        ' handled by a tick of its own.
         AddHandler Closer.Tick, Sub()
-                                    For Each Dialog As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        If Dialog.Modal And Dialog.Visible Then
-                                            Seen &= Dialog.Name & "|" & Dialog.Text & "|" & Texts(Dialog) & Message(Dialog) & vbLf
-                                            If OnDialog IsNot Nothing Then OnDialog(Dialog)
-                                            If Not Dialog.IsDisposed Then Dialog.Close()
-                                        End If
-                                    Next
+                                    Dim Dialog As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(Open) Open.Modal And Open.Visible And Not Handled.Contains(Open))
+                                    If Dialog Is Nothing Then Exit Sub
+                                    Handled.Add(Dialog)
+                                    Seen &= Dialog.Name & "|" & Dialog.Text & "|" & Texts(Dialog) & Message(Dialog) & vbLf
+                                    ' Posted, so that the timer ticks again for a dialog this one opens.
+                                    Dialog.BeginInvoke(New MethodInvoker(Sub()
+                                                                             If OnDialog IsNot Nothing Then OnDialog(Dialog)
+                                                                             If Not Dialog.IsDisposed Then Dialog.Close()
+                                                                         End Sub))
                                 End Sub
         Closer.Start()
         Try
@@ -161,6 +194,13 @@ Public Module TestUnit
         End Try
         Return Seen
     End Function
+
+    ''' <summary>Presses a message box's OK button.</summary>
+    Public Sub PressOK(ByVal Dialog As Form)
+        For Each Child As Control In Dialog.Controls
+            If TypeOf Child Is Button And Child.Text = "OK" Then CType(Child, Button).PerformClick()
+        Next
+    End Sub
 
     ''' <summary>A message box draws its text itself and keeps it in a field of its own.</summary>
     Private Function Message(ByVal Dialog As Form) As String
