@@ -26,9 +26,9 @@ Friend Class frmTolPal
 		Cmbbox_type.Items.AddRange(New Object() {"H-Type", "L-Type", "C-Type"})
 		Cmbbox_drive.Items.AddRange(New Object() {"常時運転", "ｼｽﾃﾑﾚｼﾞｽﾀで制御"})
 		HnENTBt.Text = "登録"
-		HnENTBt.SetBounds(295, 9, 88, 32)
+		HnENTBt.SetBounds(305, 9, 88, 32)
 		Me.Controls.Add(HnENTBt)
-		Me.ClientSize = New System.Drawing.Size(400, 166)
+		Me.ClientSize = New System.Drawing.Size(405, 166)
 		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
 		Me.MaximizeBox = False
 		Me.MinimizeBox = False
@@ -39,8 +39,8 @@ Friend Class frmTolPal
 	Private Sub AddRow(ByVal Caption As String, ByVal Box As System.Windows.Forms.Control, ByVal Row As Short)
 		Dim Label As New System.Windows.Forms.Label
 		Label.Text = Caption
-		Label.SetBounds(9, 12 + Row * 30, 170, 20)
-		Box.SetBounds(180, 9 + Row * 30, 105, 20)
+		Label.SetBounds(9, 12 + Row * 30, 185, 20)
+		Box.SetBounds(195, 9 + Row * 30, 105, 20)
 		If TypeOf Box Is System.Windows.Forms.ComboBox Then
 			CType(Box, System.Windows.Forms.ComboBox).DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
 		End If
