@@ -20,31 +20,22 @@ Friend Class frmDmonPal
 	Public Sub New()
 		MyBase.New()
 		Me.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-		AddRow("条件番号 (1～256)", ChText, 0)
-		AddRow("ワード1 (16進)", Word0Text, 1)
-		AddRow("ワード2 (16進)", Word1Text, 2)
-		VScroll1.SetBounds(290, 9, 20, 25)
+		frmTolPal.AddRow(Me, "条件番号 (1～256)", ChText, 0)
+		frmTolPal.AddRow(Me, "ワード1 (16進)", Word0Text, 1)
+		frmTolPal.AddRow(Me, "ワード2 (16進)", Word1Text, 2)
+		VScroll1.SetBounds(305, 9, 20, 25)
 		VScroll1.Maximum = SLBCHMAX * 2 + 1
 		VScroll1.LargeChange = 1
 		HnENTBt.Text = "登録"
-		HnENTBt.SetBounds(320, 9, 88, 32)
+		HnENTBt.SetBounds(330, 9, 88, 32)
 		ParDtCoLb.SetBounds(9, 102, 300, 20)
 		Me.Controls.AddRange(New System.Windows.Forms.Control() {VScroll1, HnENTBt, ParDtCoLb})
-		Me.ClientSize = New System.Drawing.Size(420, 130)
+		Me.ClientSize = New System.Drawing.Size(430, 130)
 		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
 		Me.MaximizeBox = False
 		Me.MinimizeBox = False
 		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
 		Me.Text = "受信データ監視設定"
-	End Sub
-
-	Private Sub AddRow(ByVal Caption As String, ByVal Box As System.Windows.Forms.TextBox, ByVal Row As Short)
-		Dim Label As New System.Windows.Forms.Label
-		Label.Text = Caption
-		Label.SetBounds(9, 12 + Row * 30, 170, 20)
-		Box.SetBounds(180, 9 + Row * 30, 105, 20)
-		Me.Controls.Add(Label)
-		Me.Controls.Add(Box)
 	End Sub
 
 	Private Sub frmDmonPal_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load

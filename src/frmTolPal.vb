@@ -37,6 +37,13 @@ Friend Class frmTolPal
 	End Sub
 
 	Private Sub AddRow(ByVal Caption As String, ByVal Box As System.Windows.Forms.Control, ByVal Row As Short)
+		AddRow(Me, Caption, Box, Row)
+	End Sub
+
+	''' <summary>
+	''' One row of a settings view: its caption, and the box (a combo box is a drop-down list).
+	''' </summary>
+	Friend Shared Sub AddRow(ByVal Owner As System.Windows.Forms.Form, ByVal Caption As String, ByVal Box As System.Windows.Forms.Control, ByVal Row As Short)
 		Dim Label As New System.Windows.Forms.Label
 		Label.Text = Caption
 		Label.SetBounds(9, 12 + Row * 30, 185, 20)
@@ -44,8 +51,8 @@ Friend Class frmTolPal
 		If TypeOf Box Is System.Windows.Forms.ComboBox Then
 			CType(Box, System.Windows.Forms.ComboBox).DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
 		End If
-		Me.Controls.Add(Label)
-		Me.Controls.Add(Box)
+		Owner.Controls.Add(Label)
+		Owner.Controls.Add(Box)
 	End Sub
 
 	Private Sub frmTolPal_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load

@@ -19,7 +19,7 @@ Public Class MonitorTest
 
                  Assert.True(Pump(Function() Mon.TextBox_HiByteArray(0).Text = "1A"))
                  Assert.Equal("05", Mon.TextBox_LoByteArray(0).Text)
-                 Assert.True(Lit(0) And Not Lit(1) And Lit(2) And Lit(9) And Not Lit(16))
+                 Assert.Equal("1010000001011000|0", String.Concat(Enumerable.Range(0, 16).Select(Function(Led) If(Lit(Led), "1", "0"))) & "|" & If(Lit(16), "1", "0"))
                  Assert.True(Pump(Function() Mon.UnitSTTx.Text.Contains("ボードレディ")))
                  Assert.Contains("多重通信運転", Mon.UnitSTTx.Text)
 

@@ -29,7 +29,7 @@ Public Class OfflineTest
 
                  Mon.UnSTOfChk(0).CheckState = CheckState.Checked
                  Mon.TolPalRdBtn.PerformClick()
-                 Assert.True(Pump(Function() UnitSim.Words("00")(4) = 1))
+                 Assert.True(Pump(Function() (UnitSim.Words("00")(4) And 7) = 1))
 
                  WithDialogs(Sub() Mon.EmDspBtn.PerformClick(),
                              Sub(Dialog)

@@ -34,7 +34,6 @@ Public Module TestUnit
     End Property
     Private ReadOnly Jobs As New System.Collections.Concurrent.BlockingCollection(Of Action)
     Private Socat As Process
-    Private Line As FileStream
 
     ''' <summary>Runs a test body on the one UI thread, after Main's start steps.</summary>
     Public Sub OnUi(ByVal Body As Action)
@@ -104,26 +103,31 @@ Public Module TestUnit
         PrDtCoCHK()
     End Sub
 
-    ''' <summary>Links COM1 in the program's folder to a tty whose far end answers like the unit.</summary>
+    ''' <summary>
+    ''' Links COM1 in the program's folder to a new tty pair whose far end answers like the unit,
+    ''' so that no reply of an earlier test is left in it.
+    ''' </summary>
     Public Sub LinkUnit()
-        If Socat Is Nothing Then
-            Dim UnitEnd As String = Path.Combine(Path.GetTempPath(), "ELTELIX-UNIT1")
-            File.Delete(UnitEnd)
-            File.Delete(ProgramDir & "/COM1")
-            Socat = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & ProgramDir & "/COM1 pty,raw,echo=0,link=" & UnitEnd) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
-            Dim Waited As Integer = 0
-            Do Until File.Exists(UnitEnd) And File.Exists(ProgramDir & "/COM1") Or Waited > 100
-                Thread.Sleep(50) : Waited += 1
-            Loop
-            Line = New FileStream(UnitEnd, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
-            Dim Reader As New Thread(AddressOf AnswerFrames)
-            Reader.IsBackground = True
-            Reader.Start()
+        If Socat IsNot Nothing Then
+            Socat.Kill()
+            Socat.WaitForExit()
         End If
+        Dim UnitEnd As String = Path.Combine(Path.GetTempPath(), "ELTELIX-UNIT1")
+        File.Delete(UnitEnd)
+        File.Delete(ProgramDir & "/COM1")
+        Socat = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & ProgramDir & "/COM1 pty,raw,echo=0,link=" & UnitEnd) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        Dim Waited As Integer = 0
+        Do Until File.Exists(UnitEnd) And File.Exists(ProgramDir & "/COM1") Or Waited > 100
+            Thread.Sleep(50) : Waited += 1
+        Loop
+        Dim Reader As New Thread(AddressOf AnswerFrames)
+        Reader.IsBackground = True
+        Reader.Start(New FileStream(UnitEnd, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1))
         Mon.ComConn()
     End Sub
 
-    Private Sub AnswerFrames()
+    Private Sub AnswerFrames(ByVal Stream As Object)
+        Dim Line As FileStream = CType(Stream, FileStream)
         Dim Pending As String = ""
         Dim Buffer(4095) As Byte
         Do
