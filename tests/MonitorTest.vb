@@ -20,8 +20,8 @@ Public Class MonitorTest
                  Assert.True(Pump(Function() Mon.TextBox_HiByteArray(0).Text = "1A"))
                  Assert.Equal("05", Mon.TextBox_LoByteArray(0).Text)
                  Assert.Equal("1010000001011000|0", String.Concat(Enumerable.Range(0, 16).Select(Function(Led) If(Lit(Led), "1", "0"))) & "|" & If(Lit(16), "1", "0"))
-                 Assert.True(Pump(Function() Mon.UnitSTTx.Text.Contains("ボードレディ")))
-                 Assert.Contains("多重通信運転", Mon.UnitSTTx.Text)
+                 Assert.True(Pump(Function() Mon.UnitSTTx.Text.Contains("多重通信運転")))
+                 Assert.Contains("ボードレディ", Mon.UnitSTTx.Text)
 
                  Mon.DspTpComb.SelectedIndex = 1
                  Assert.True(Pump(Function() Mon.TextBox_LoByteArray(0).Text = "F0"))

@@ -58,6 +58,21 @@ Public Class SettingsTest
     End Sub
 
     <Fact>
+    Public Sub CancelDropsTheUnsentChangesForTheUnitsOwn()
+        OnUi(Sub()
+                 UnitSim.Words("03")(161) = 7
+                 LinkUnit()
+                 EndADDVr = 99
+                 Mon.Command1.BackColor = ColorTranslator.FromOle(&HFF)
+                 Mon.Btn_FileWrite.BackColor = ColorTranslator.FromOle(&HFF)
+                 Mon.TolFlcansBtn.Visible = True
+                 Assert.Contains("破棄", WithDialogs(Sub() Mon.TolFlcansBtn.PerformClick(), AddressOf PressOK))
+                 Assert.True(Pump(Function() EndADDVr = 7))
+                 Assert.False(IsRed(Mon.Command1) Or IsRed(Mon.Btn_FileWrite) Or Mon.TolFlcansBtn.Visible)
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FileButtonOpensTheFileChooser()
         OnUi(Sub()
                  Assert.Contains("ファイル指定", WithDialogs(Sub() Mon.FileOpnBtn.PerformClick()))

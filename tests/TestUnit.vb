@@ -89,11 +89,22 @@ Public Module TestUnit
         UnitSim.Memory.Clear()
         Mon.CloseComPort()
         DefaultForms.frmMon = Nothing
-        UaTRXFlg = 0 : UaPRTmd = 0 : RcvStep = 0 : OflMode = 0 : ToLnDSPmode = 0 : ToLnDSPno = 0
-        TolComCfl = 0 : TolUaRXTmCo = 0 : TolUaRXTmO = 0 : TolUaRXErFl = 0 : ToLnPalChgFl = 0
-        Array.Clear(UaTXrq, 0, UaTXrq.Length)
+        ' The program's modules start as in a new process, then take Main's first values.
+        For Each Holder As Type In {GetType(mdlMain), GetType(mdlCom)}
+            For Each Field As Reflection.FieldInfo In Holder.GetFields(Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+                If Field.IsLiteral Or Field.IsInitOnly Then Continue For
+                If Field.FieldType.IsArray Then
+                    Array.Clear(CType(Field.GetValue(Nothing), Array), 0, CType(Field.GetValue(Nothing), Array).Length)
+                Else
+                    Field.SetValue(Nothing, If(Field.FieldType.IsValueType, Activator.CreateInstance(Field.FieldType), Nothing))
+                End If
+            Next
+        Next
         UaTXrq(0) = 16
         ComPortNum = 1
+        TolType = 1
+        TolSoftVer = 100
+        Mon.tmrRedrawMon.Enabled = True
         Mon.tmrRcvTimeout.Interval = 1000
         UaTXAddDtcTB = New Object() {"", "03A000850001", "042501000002", "052501050002", "062A001A0003", "000400920000", "009601000000", "019601000000", "029600010000", "000400010000", "000600100000", "001600800000", "000000000000", "000000000000", "000000000000", "029C01000C", "00000004F1", "00040092FC", "00960100FD", "01960100FE", "0296000604", "03A000850E", "04250100F9", "05250105FF", "062A001A18"}
         LoadPref(ProgramDir & PrefFile)
