@@ -123,7 +123,7 @@ Public Module TestUnit
             Socat.Kill()
             Socat.WaitForExit()
         End If
-        Dim UnitEnd As String = Path.Combine(Path.GetTempPath(), "ELTELIX-UNIT1")
+        Dim UnitEnd As String = Path.Combine(Path.GetTempPath(), "ELTELIX-UNIT-" & Process.GetCurrentProcess().Id)
         File.Delete(UnitEnd)
         File.Delete(ProgramDir & "/COM1")
         Socat = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & ProgramDir & "/COM1 pty,raw,echo=0,link=" & UnitEnd) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
