@@ -156,6 +156,13 @@ Partial Friend Class frmMon
 		End If
 		If UntWtchk() = False Then Exit Sub
 		TolComCfl = 1
+		QueueSettingsRead()
+	End Sub
+
+	''' <summary>
+	''' Queues the reads of the unit's settings (requests 21 to 24).
+	''' </summary>
+	Private Sub QueueSettingsRead()
 		OFLUaTX(21)
 		OFLUaTX(22)
 		OFLUaTX(23)
@@ -306,10 +313,7 @@ Partial Friend Class frmMon
 		Btn_FileWrite.BackColor = ColorTranslator.FromOle(&HC0C0C0)
 		TolFlcansBtn.Visible = False
 		ComConn()
-		OFLUaTX(21)
-		OFLUaTX(22)
-		OFLUaTX(23)
-		OFLUaTX(24)
+		QueueSettingsRead()
 	End Sub
 
 	Private Sub cmdToolPref_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdToolPref.Click
