@@ -8,6 +8,8 @@ Partial Friend Class frmMon
 	Private Sub frmMon_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		MakePictureArray()
 		MakeLabelByteArray()
+		' Offline mode shows this label in place of 子局機能設定; OflStop hides it again.
+		Label_SlaveSetting.Visible = False
 
 		DspTpComb.Items.Clear()
 		DspTpComb.Items.Add("送信データ")
@@ -75,6 +77,7 @@ Partial Friend Class frmMon
 			Label_CommStatus.Text = "未接続"
 			PictureBox_CommStatus.BackColor = ColorTranslator.FromOle(&HC0C0FF)
 			TolConeBtn.Visible = True
+			TolConeBtn.BringToFront()
 		End If
 	End Sub
 

@@ -91,6 +91,7 @@ Public Class LinkTest
                  Mon.ComConn()
                  Assert.Equal("未接続", Mon.Label_CommStatus.Text)
                  Assert.True(Mon.TolConeBtn.Visible)
+                 Assert.True(ReachesByClick(Mon.TolConeBtn))
                  Assert.Equal(0, UaTRXFlg)
                  Assert.False(Pump(Function() UaTXrq(0) <> 16, 1))
              End Sub)

@@ -10,6 +10,7 @@ Public Class StartTest
                  Assert.Equal(32, Mon.TextBox_LoByteArray.Count(Function(Box) Box IsNot Nothing))
                  Assert.Equal(4, Mon.DspTpComb.Items.Count)
                  Assert.Equal("マスタ機能 無", Mon.lblMode.Text)
+                 Assert.True(ReachesByClick(Mon.SlbPaBtn))
              End Sub)
     End Sub
 

@@ -239,6 +239,12 @@ Public Module TestInput
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, New Object() {EventArgs.Empty})
     End Sub
 
+    ''' <summary>True when a click at the control's centre reaches it, not another control on top.</summary>
+    Public Function ReachesByClick(ByVal Target As Control) As Boolean
+        Dim Centre As New Point(Target.Left + Target.Width \ 2, Target.Top + Target.Height \ 2)
+        Return Target.Parent.GetChildAtPoint(Centre, GetChildAtPointSkip.Invisible) Is Target
+    End Function
+
     Public Sub UserScroll(ByVal Bar As ScrollBar, ByVal Value As Integer)
         Bar.Value = Value
         GetType(ScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Bar, New Object() {New ScrollEventArgs(ScrollEventType.SmallIncrement, Value)})
