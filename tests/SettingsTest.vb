@@ -27,20 +27,26 @@ Public Class SettingsTest
     <Fact>
     Public Sub PlcSettingIsSavedAndReadBackFromTheFile()
         OnUi(Sub()
+                 Dim Closing As Boolean = False, Closed As Boolean = False
                  WithDialogs(Sub() Mon.EthSecPBtn.PerformClick(),
                              Sub(Dialog)
                                  Dim Ether As frmEtherPal = CType(Dialog, frmEtherPal)
-                                 Ether.Text1.Text = "5000"
+                                 AddHandler Ether.FormClosing, Sub() Closing = True
                                  Ether.Text2.Text = "6000"
                                  Ether.Text3.Text = "4"
                                  Ether.IpAddText(0).Text = "192"
                                  Ether.IpAddText(1).Text = "168"
                                  Ether.IpAddText(2).Text = "1"
                                  Ether.IpAddText(3).Text = "10"
+                                 Ether.PLCdvNoHEXText(1).Text = "1500"
+                                 Ether.PLCDvsetBtn(1).PerformClick()
                                  Ether.HnENTBt.PerformClick()
+                                 Closed = Closing
                              End Sub)
+                 Assert.True(Closed)
                  Assert.Equal("192.168.1.10", Mon.LblIPaddTol.Text)
                  Assert.Equal(6000, EthIPportPLC)
+                 Assert.Equal(1500, PLCdv2(0))
                  Assert.True(IsRed(Mon.Btn_FileWrite))
 
                  Dim Saved As String = Path.Combine(Path.GetTempPath(), "ELTELIX-saved.csv")
@@ -49,10 +55,11 @@ Public Class SettingsTest
                  Assert.False(IsRed(Mon.Btn_FileWrite))
                  Assert.Equal(0, ToLnPalChgFl)
 
-                 EthIPadd(0) = 0 : EthIPportPLC = 0
+                 EthIPadd(0) = 0 : EthIPportPLC = 0 : PLCdv2(0) = 0
                  Dim Seen As String = WithDialogs(Sub() Mon.FileRBtn.PerformClick(), AddressOf PressOK)
                  Assert.Contains("破棄", Seen)
                  Assert.Equal(6000, EthIPportPLC)
+                 Assert.Equal(1500, PLCdv2(0))
                  Assert.Equal("192.168.1.10", Mon.LblIPaddTol.Text)
              End Sub)
     End Sub
