@@ -175,9 +175,9 @@ Partial Friend Class frmEtherPal
         Else
             EthProtSel = 1
             RetryNMBText.Text = (RetryNMBCo)
-            ' "/" binds tighter than "And", so the quotient is masked to 0..255. With NodeNMB =
-            ' &H0A05, MyNodeText shows "A" and MateNodeText shows "5".
-            MyNodeText.Text = Hex(NodeNMB / &H100 And &HFF)
+            ' The high byte is masked and shifted down by integer division. With NodeNMB = &H0A05,
+            ' MyNodeText shows "A" and MateNodeText shows "5".
+            MyNodeText.Text = Hex((NodeNMB And &HFF00) \ &H100)
             MateNodeText.Text = Hex(NodeNMB And &HFFS)
             EthPROComb.SelectedIndex = 1
             Label1(19).Visible = True

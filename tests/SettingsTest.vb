@@ -61,6 +61,10 @@ Public Class SettingsTest
                  Assert.Equal(6000, EthIPportPLC)
                  Assert.Equal(1500, PLCdv2(0))
                  Assert.Equal("192.168.1.10", Mon.LblIPaddTol.Text)
+
+                 EthProtSel = 1 : EthTmout = 100 : NodeNMB = &HB80
+                 WithDialogs(Sub() Mon.EthSecPBtn.PerformClick(), Sub(Dialog) CType(Dialog, frmEtherPal).HnENTBt.PerformClick())
+                 Assert.Equal(&HB80, NodeNMB)
              End Sub)
     End Sub
 
