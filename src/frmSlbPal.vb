@@ -13,6 +13,7 @@ Friend Class frmSlbPal
         If Not FormInitializedFLG Then Exit Sub
 		Cmbbox_model.Visible = False
 		Cmbbox_RX.Visible = False
+		Label_RX.Visible = False
 		Label_TX.Visible = False
 		Cmbbox_TX.Visible = False
 		Rsg2Comb.Visible = False
@@ -376,11 +377,12 @@ Friend Class frmSlbPal
 					
 					SlbStDtVr(WRNo1) = SlbStDtVr(WRNo1) And j ' RxDataRetention
 					' The bit was just cleared, so adding it has the same effect as Or. Any
-					' nonzero index counts as hold.
-					If Cmbbox_RX.SelectedIndex Then SlbStDtVr(WRNo1) = SlbStDtVr(WRNo1) + k
+					' nonzero index counts as hold, but only for a type with that side: 8S has no
+					' receive side, and only 4S4R(A), 4S4R(B) and 8S have a send side.
+					If Cmbbox_model.SelectedIndex <> 5 AndAlso Cmbbox_RX.SelectedIndex <> 0 Then SlbStDtVr(WRNo1) = SlbStDtVr(WRNo1) + k
 					
 					SlbStDtVr(WRNo1) = SlbStDtVr(WRNo1) And SlbERTMP ' TxDataRetention
-					If Cmbbox_TX.SelectedIndex Then SlbStDtVr(WRNo1) = SlbStDtVr(WRNo1) + SlbERTMP2
+					If Cmbbox_model.SelectedIndex >= 3 AndAlso Cmbbox_model.SelectedIndex <= 5 AndAlso Cmbbox_TX.SelectedIndex <> 0 Then SlbStDtVr(WRNo1) = SlbStDtVr(WRNo1) + SlbERTMP2
 					
 					If Cmbbox_model.SelectedIndex <> 5 Then
 						' Collation metod

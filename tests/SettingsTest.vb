@@ -10,6 +10,7 @@ Public Class SettingsTest
         OnUi(Sub()
                  Assert.Contains("frmSlbPal", WithDialogs(Sub() Mon.SlbPaBtn.PerformClick()))
                  Dim Channel As String = ""
+                 SlbStDtVr(1) = &H2400     ' channel 3: 4S4R(A) holding its send data
                  WithDialogs(Sub() UserClick(Mon.SType(3)),
                              Sub(Dialog)
                                  Dim Slave As frmSlbPal = CType(Dialog, frmSlbPal)
@@ -18,7 +19,7 @@ Public Class SettingsTest
                                  Slave.HnENTBt.PerformClick()
                              End Sub)
                  Assert.Equal("3", Channel)
-                 Assert.Equal(&H700, SlbStDtVr(1) And &H700)
+                 Assert.Equal(&H700, SlbStDtVr(1))
                  Assert.Equal("8R", Mon.SType(3).Text)
                  Assert.True(IsRed(Mon.Command1))
              End Sub)
