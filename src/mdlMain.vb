@@ -950,6 +950,7 @@ Module mdlMain
 
                             '//頻繁に描画更新かかる問題
                             Call DFlgfrmDSP()
+                            frmMon.lblInTitle.Text = "監視条件成立フラグ"
 
                         End If
                         ' The loop leaves after jj = 15, so ToLnDFlg is never read past its last

@@ -34,6 +34,7 @@ Public Class MonitorTest
                  Mon.DspTpComb.SelectedIndex = 3
                  Assert.True(Pump(Function() Mon.TextBox_HiByteArray(0).Text = "80" And Mon.TextBox_LoByteArray(0).Text = "01"))
                  Assert.Equal("17～", Mon.lblUID(1).Text)
+                 Assert.Equal("監視条件成立フラグ", Mon.lblInTitle.Text)
 
                  Mon.Button_Mon.PerformClick()
                  Assert.Equal("モニタ開始", Mon.Button_Mon.Text)
