@@ -25,7 +25,7 @@ Friend Class frmSlbPal
 		SlbCHselBt_Click(SlbCHselBt, New System.EventArgs())
 	End Sub
 	
-	Private Sub hogege()
+	Private Sub SelectChannel()
 		If IsDigit(ChText.Text) = False Then Exit Sub
 		If CDbl(ChText.Text) > 127 Then
 			ChText.Text = CStr(0)
