@@ -101,7 +101,7 @@ Partial Friend Class frmEtherPal
             MateNodeText.Visible = False
             ' The decimal and hex boxes are filled from the same value, so the two agree after
             ' every redraw.
-            EthTempD4 = MixIntger(PLCdv1(1), PLCdv1(0))
+            EthTempD4 = MixInteger(PLCdv1(1), PLCdv1(0))
             PLCdvNoText(0).Text = EthTempD4   '...アドレス
             PLCdvNoHEXText(0).Text = Hex(EthTempD4)  '...アドレス１６進表記
             PLCdvComb(0).Items.Clear()
@@ -117,7 +117,7 @@ Partial Friend Class frmEtherPal
                 PLCdvComb(0).SelectedIndex = 1
             End If
 
-            EthTempD4 = MixIntger(PLCdv2(1), PLCdv2(0))
+            EthTempD4 = MixInteger(PLCdv2(1), PLCdv2(0))
             PLCdvNoText(1).Text = EthTempD4   '...アドレス
             PLCdvNoHEXText(1).Text = Hex(EthTempD4)  '...アドレス１６進表記
             PLCdvComb(1).Items.Clear()
@@ -131,7 +131,7 @@ Partial Friend Class frmEtherPal
                 PLCdvComb(1).SelectedIndex = 1
             End If
 
-            EthTempD4 = MixIntger(PLCdv3(1), PLCdv3(0))
+            EthTempD4 = MixInteger(PLCdv3(1), PLCdv3(0))
             PLCdvNoText(2).Text = EthTempD4   '...アドレス
             PLCdvNoHEXText(2).Text = Hex(EthTempD4)  '...アドレス１６進表記
             PLCdvComb(2).Items.Clear()
@@ -145,7 +145,7 @@ Partial Friend Class frmEtherPal
                 PLCdvComb(2).SelectedIndex = 1
             End If
 
-            EthTempD4 = MixIntger(PLCdv4(1), PLCdv4(0))
+            EthTempD4 = MixInteger(PLCdv4(1), PLCdv4(0))
             PLCdvNoText(3).Text = EthTempD4   '...アドレス
             PLCdvNoHEXText(3).Text = Hex(EthTempD4)  '...アドレス１６進表記
             PLCdvComb(3).Items.Clear()
@@ -159,7 +159,7 @@ Partial Friend Class frmEtherPal
                 PLCdvComb(3).SelectedIndex = 1
             End If
 
-            EthTempD4 = MixIntger(PLCdv5(1), PLCdv5(0))
+            EthTempD4 = MixInteger(PLCdv5(1), PLCdv5(0))
             PLCdvNoText(4).Text = EthTempD4   '...アドレス
             PLCdvNoHEXText(4).Text = Hex(EthTempD4)  '...アドレス１６進表記
             PLCdvComb(4).Items.Clear()
@@ -186,7 +186,7 @@ Partial Friend Class frmEtherPal
             MyNodeText.Visible = True
             Label1(22).Visible = True
             MateNodeText.Visible = True
-            EthTempD4 = MixIntger(PLCdv1(1), PLCdv1(0))
+            EthTempD4 = MixInteger(PLCdv1(1), PLCdv1(0))
             PLCdvNoText(0).Text = EthTempD4   '...アドレス
             PLCdvNoHEXText(0).Text = Hex(EthTempD4)  '...アドレス１６進表記
             PLCdvComb(0).Items.Clear()
@@ -201,7 +201,7 @@ Partial Friend Class frmEtherPal
                 PLCdvComb(0).SelectedIndex = 1
             End If
 
-            EthTempD4 = MixIntger(PLCdv2(1), PLCdv2(0))
+            EthTempD4 = MixInteger(PLCdv2(1), PLCdv2(0))
             PLCdvNoText(1).Text = EthTempD4   '...アドレス
             PLCdvNoHEXText(1).Text = Hex(EthTempD4)  '...アドレス１６進表記
             PLCdvComb(1).Items.Clear()
@@ -215,7 +215,7 @@ Partial Friend Class frmEtherPal
                 PLCdvComb(1).SelectedIndex = 1
             End If
 
-            EthTempD4 = MixIntger(PLCdv3(1), PLCdv3(0))
+            EthTempD4 = MixInteger(PLCdv3(1), PLCdv3(0))
             PLCdvNoText(2).Text = EthTempD4   '...アドレス
             PLCdvNoHEXText(2).Text = Hex(EthTempD4)  '...アドレス１６進表記
             PLCdvComb(2).Items.Clear()
@@ -229,7 +229,7 @@ Partial Friend Class frmEtherPal
                 PLCdvComb(2).SelectedIndex = 1
             End If
 
-            EthTempD4 = MixIntger(PLCdv4(1), PLCdv4(0))
+            EthTempD4 = MixInteger(PLCdv4(1), PLCdv4(0))
             PLCdvNoText(3).Text = EthTempD4   '...アドレス
             PLCdvNoHEXText(3).Text = Hex(EthTempD4)  '...アドレス１６進表記
             PLCdvComb(3).Items.Clear()
@@ -243,7 +243,7 @@ Partial Friend Class frmEtherPal
                 PLCdvComb(3).SelectedIndex = 1
             End If
 
-            EthTempD4 = MixIntger(PLCdv5(1), PLCdv5(0))
+            EthTempD4 = MixInteger(PLCdv5(1), PLCdv5(0))
             PLCdvNoText(4).Text = EthTempD4   '...アドレス
             PLCdvNoHEXText(4).Text = Hex(EthTempD4)  '...アドレス１６進表記
             PLCdvComb(4).Items.Clear()
@@ -312,7 +312,7 @@ Partial Friend Class frmEtherPal
             PLCCOmComb(5).SelectedIndex = 1
         End If
 
-        EthTempD4 = MixIntger(PLCdv1(1), PLCdv1(0))
+        EthTempD4 = MixInteger(PLCdv1(1), PLCdv1(0))
         PLCdvNoText(0).Text = EthTempD4   '...アドレス
         PLCdvNoHEXText(0).Text = Hex(EthTempD4)  '...アドレス１６進表記
         PLCdvComb(0).Items.Clear()

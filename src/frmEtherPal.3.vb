@@ -371,7 +371,7 @@ Partial Friend Class frmEtherPal
 				' is set.
 				If EthProtSel = 0 Then
 					If CInt(PLCdvNoText(0).Text) > PLCDVNOMAX Then
-						PLCdvNoText(0).Text = CStr(MixIntger(PLCdv1(1), PLCdv1(0)))
+						PLCdvNoText(0).Text = CStr(MixInteger(PLCdv1(1), PLCdv1(0)))
 						Dim TITLE As String
 						Dim MESSAGE As String
 						Dim RESP As MsgBoxResult
@@ -398,7 +398,7 @@ Partial Friend Class frmEtherPal
 						PLCdv1(1) = BUNNO + ERRADR
 					End If
 					If CInt(PLCdvNoText(1).Text) > PLCDVNOMAX Then
-						PLCdvNoText(1).Text = CStr(MixIntger(PLCdv2(1), PLCdv2(0)))
+						PLCdvNoText(1).Text = CStr(MixInteger(PLCdv2(1), PLCdv2(0)))
 						Dim TITLE As String
 						Dim MESSAGE As String
 						Dim RESP As MsgBoxResult
@@ -421,7 +421,7 @@ Partial Friend Class frmEtherPal
 						PLCdv2(1) = BUNNO + ERRADR
 					End If
 					If CInt(PLCdvNoText(2).Text) > PLCDVNOMAX Then
-						PLCdvNoText(2).Text = CStr(MixIntger(PLCdv3(1), PLCdv3(0)))
+						PLCdvNoText(2).Text = CStr(MixInteger(PLCdv3(1), PLCdv3(0)))
 						Dim TITLE As String
 						Dim MESSAGE As String
 						Dim RESP As MsgBoxResult
@@ -444,7 +444,7 @@ Partial Friend Class frmEtherPal
 						PLCdv3(1) = BUNNO + ERRADR
 					End If
 					If CInt(PLCdvNoText(3).Text) > PLCDVNOMAX Then
-						PLCdvNoText(3).Text = CStr(MixIntger(PLCdv4(1), PLCdv4(0)))
+						PLCdvNoText(3).Text = CStr(MixInteger(PLCdv4(1), PLCdv4(0)))
 						Dim TITLE As String
 						Dim MESSAGE As String
 						Dim RESP As MsgBoxResult
@@ -467,7 +467,7 @@ Partial Friend Class frmEtherPal
 						PLCdv4(1) = BUNNO + ERRADR
 					End If
 					If CInt(PLCdvNoText(4).Text) > PLCDVNOMAX Then
-						PLCdvNoText(4).Text = CStr(MixIntger(PLCdv5(1), PLCdv5(0)))
+						PLCdvNoText(4).Text = CStr(MixInteger(PLCdv5(1), PLCdv5(0)))
 						Dim TITLE As String
 						Dim MESSAGE As String
 						Dim RESP As MsgBoxResult
@@ -496,7 +496,7 @@ Partial Friend Class frmEtherPal
 					Select Case PLCdvComb(0).SelectedIndex
 						Case 0
 							If CInt(PLCdvNoText(0).Text) > PLCOMWMAX Then
-								PLCdvNoText(0).Text = CStr(MixIntger(PLCdv1(1), PLCdv1(0)))
+								PLCdvNoText(0).Text = CStr(MixInteger(PLCdv1(1), PLCdv1(0)))
 								Dim TITLE As String
 								Dim MESSAGE As String
 								Dim RESP As MsgBoxResult
@@ -509,7 +509,7 @@ Partial Friend Class frmEtherPal
 							End If
 						Case Else
 							If CInt(PLCdvNoText(0).Text) > PLCOMDMAX Then
-								PLCdvNoText(0).Text = CStr(MixIntger(PLCdv1(1), PLCdv1(0)))
+								PLCdvNoText(0).Text = CStr(MixInteger(PLCdv1(1), PLCdv1(0)))
 								Dim TITLE As String
 								Dim MESSAGE As String
 								Dim RESP As MsgBoxResult
@@ -530,7 +530,7 @@ Partial Friend Class frmEtherPal
 					Select Case PLCdvComb(1).SelectedIndex
 						Case 0
 							If CInt(PLCdvNoText(1).Text) > PLCOMWMAX Then
-								PLCdvNoText(1).Text = CStr(MixIntger(PLCdv2(1), PLCdv2(0)))
+								PLCdvNoText(1).Text = CStr(MixInteger(PLCdv2(1), PLCdv2(0)))
 								Dim TITLE As String
 								Dim MESSAGE As String
 								Dim RESP As MsgBoxResult
@@ -543,7 +543,7 @@ Partial Friend Class frmEtherPal
 							End If
 						Case Else
 							If CInt(PLCdvNoText(1).Text) > PLCOMDMAX Then
-								PLCdvNoText(1).Text = CStr(MixIntger(PLCdv2(1), PLCdv2(0)))
+								PLCdvNoText(1).Text = CStr(MixInteger(PLCdv2(1), PLCdv2(0)))
 								Dim TITLE As String
 								Dim MESSAGE As String
 								Dim RESP As MsgBoxResult
@@ -564,7 +564,7 @@ Partial Friend Class frmEtherPal
 					Select Case PLCdvComb(2).SelectedIndex
 						Case 0
 							If CInt(PLCdvNoText(2).Text) > PLCOMWMAX Then
-								PLCdvNoText(2).Text = CStr(MixIntger(PLCdv3(1), PLCdv3(0)))
+								PLCdvNoText(2).Text = CStr(MixInteger(PLCdv3(1), PLCdv3(0)))
 								Dim TITLE As String
 								Dim MESSAGE As String
 								Dim RESP As MsgBoxResult
@@ -577,7 +577,7 @@ Partial Friend Class frmEtherPal
 							End If
 						Case Else
 							If CInt(PLCdvNoText(2).Text) > PLCOMDMAX Then
-								PLCdvNoText(2).Text = CStr(MixIntger(PLCdv3(1), PLCdv3(0)))
+								PLCdvNoText(2).Text = CStr(MixInteger(PLCdv3(1), PLCdv3(0)))
 								Dim TITLE As String
 								Dim MESSAGE As String
 								Dim RESP As MsgBoxResult
@@ -598,7 +598,7 @@ Partial Friend Class frmEtherPal
 					Select Case PLCdvComb(3).SelectedIndex
 						Case 0
 							If CInt(PLCdvNoText(3).Text) > PLCOMWMAX Then
-								PLCdvNoText(3).Text = CStr(MixIntger(PLCdv4(1), PLCdv4(0)))
+								PLCdvNoText(3).Text = CStr(MixInteger(PLCdv4(1), PLCdv4(0)))
 								Dim TITLE As String
 								Dim MESSAGE As String
 								Dim RESP As MsgBoxResult
@@ -611,7 +611,7 @@ Partial Friend Class frmEtherPal
 							End If
 						Case Else
 							If CInt(PLCdvNoText(3).Text) > PLCOMDMAX Then
-								PLCdvNoText(3).Text = CStr(MixIntger(PLCdv4(1), PLCdv4(0)))
+								PLCdvNoText(3).Text = CStr(MixInteger(PLCdv4(1), PLCdv4(0)))
 								Dim TITLE As String
 								Dim MESSAGE As String
 								Dim RESP As MsgBoxResult
@@ -632,7 +632,7 @@ Partial Friend Class frmEtherPal
 					Select Case PLCdvComb(4).SelectedIndex
 						Case 0
 							If CInt(PLCdvNoText(4).Text) > PLCOMWMAX Then
-								PLCdvNoText(4).Text = CStr(MixIntger(PLCdv5(1), PLCdv5(0)))
+								PLCdvNoText(4).Text = CStr(MixInteger(PLCdv5(1), PLCdv5(0)))
 								Dim TITLE As String
 								Dim MESSAGE As String
 								Dim RESP As MsgBoxResult
@@ -645,7 +645,7 @@ Partial Friend Class frmEtherPal
 							End If
 						Case Else
 							If CInt(PLCdvNoText(4).Text) > PLCOMDMAX Then
-								PLCdvNoText(4).Text = CStr(MixIntger(PLCdv5(1), PLCdv5(0)))
+								PLCdvNoText(4).Text = CStr(MixInteger(PLCdv5(1), PLCdv5(0)))
 								Dim TITLE As String
 								Dim MESSAGE As String
 								Dim RESP As MsgBoxResult

@@ -9,10 +9,10 @@ Partial Friend Class frmEtherPal
     ''' <summary>
     ''' Only HiWord's low byte is kept: &amp;H1234 and &amp;H5678 give &amp;H345678.
     ''' </summary>
-    Private Function MixIntger(ByVal HiWord As Integer, ByVal LoWord As Integer) As Integer
-        MixIntger = ((HiWord And &HFF&) * 65536)
+    Private Function MixInteger(ByVal HiWord As Integer, ByVal LoWord As Integer) As Integer
+        MixInteger = ((HiWord And &HFF&) * 65536)
         ' LoWord is added unmasked, so keep it within 0 to 65535.
-        MixIntger = MixIntger + LoWord
+        MixInteger = MixInteger + LoWord
     End Function
 
 End Class

@@ -160,8 +160,8 @@ Partial Friend Class frmMon
 		Me.AutoScroll = True
 		Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
 		Me.ClientSize = New System.Drawing.Size(911, 595)
-		Me.Controls.Add(Lablel_BlindPortUnder)
-		Me.Controls.Add(Lablel_BlindSlaveSetting)
+		Me.Controls.Add(Label_BlindPortUnder)
+		Me.Controls.Add(Label_BlindSlaveSetting)
 		Me.Controls.Add(Label_SlaveSetting)
 		Me.Controls.Add(_IoBtUTx_31)
 		Me.Controls.Add(_IoBtDTx_31)

@@ -183,17 +183,17 @@ Partial Friend Class frmMon
         Me.Image3.TabIndex = 335
         Me.Image3.TabStop = False
         '
-        'Lablel_BlindSlaveSetting
+        'Label_BlindSlaveSetting
         '
-        Me.Lablel_BlindSlaveSetting.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Lablel_BlindSlaveSetting.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Lablel_BlindSlaveSetting.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Lablel_BlindSlaveSetting.Location = New System.Drawing.Point(538, 59)
-        Me.Lablel_BlindSlaveSetting.Name = "Lablel_BlindSlaveSetting"
-        Me.Lablel_BlindSlaveSetting.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Lablel_BlindSlaveSetting.Size = New System.Drawing.Size(254, 459)
-        Me.Lablel_BlindSlaveSetting.TabIndex = 239
-        Me.Lablel_BlindSlaveSetting.Visible = False
+        Me.Label_BlindSlaveSetting.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label_BlindSlaveSetting.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label_BlindSlaveSetting.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label_BlindSlaveSetting.Location = New System.Drawing.Point(538, 59)
+        Me.Label_BlindSlaveSetting.Name = "Label_BlindSlaveSetting"
+        Me.Label_BlindSlaveSetting.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label_BlindSlaveSetting.Size = New System.Drawing.Size(254, 459)
+        Me.Label_BlindSlaveSetting.TabIndex = 239
+        Me.Label_BlindSlaveSetting.Visible = False
         '
         'LabelEthernetProtocol
         '
@@ -223,17 +223,17 @@ Partial Friend Class frmMon
         Me.MonSlbErLbl.Text = "ビット0：送信フラグエラー"
         Me.MonSlbErLbl.Visible = False
         '
-        'Lablel_BlindPortUnder
+        'Label_BlindPortUnder
         '
-        Me.Lablel_BlindPortUnder.BackColor = System.Drawing.Color.Transparent
-        Me.Lablel_BlindPortUnder.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Lablel_BlindPortUnder.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Lablel_BlindPortUnder.Location = New System.Drawing.Point(133, 309)
-        Me.Lablel_BlindPortUnder.Name = "Lablel_BlindPortUnder"
-        Me.Lablel_BlindPortUnder.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Lablel_BlindPortUnder.Size = New System.Drawing.Size(407, 209)
-        Me.Lablel_BlindPortUnder.TabIndex = 238
-        Me.Lablel_BlindPortUnder.Visible = False
+        Me.Label_BlindPortUnder.BackColor = System.Drawing.Color.Transparent
+        Me.Label_BlindPortUnder.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label_BlindPortUnder.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label_BlindPortUnder.Location = New System.Drawing.Point(133, 309)
+        Me.Label_BlindPortUnder.Name = "Label_BlindPortUnder"
+        Me.Label_BlindPortUnder.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label_BlindPortUnder.Size = New System.Drawing.Size(407, 209)
+        Me.Label_BlindPortUnder.TabIndex = 238
+        Me.Label_BlindPortUnder.Visible = False
         '
         '_Label24_1
         '

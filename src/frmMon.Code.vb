@@ -248,8 +248,8 @@ Partial Friend Class frmMon
 	''' </summary>
 	Public Sub ChangeLabelColor(ByVal co As Integer)
 		Me.BackColor = ColorTranslator.FromOle(co)
-		Lablel_BlindPortUnder.BackColor = ColorTranslator.FromOle(co)
-		Lablel_BlindSlaveSetting.BackColor = ColorTranslator.FromOle(co)
+		Label_BlindPortUnder.BackColor = ColorTranslator.FromOle(co)
+		Label_BlindSlaveSetting.BackColor = ColorTranslator.FromOle(co)
 	End Sub
 
 #End Region

@@ -36,10 +36,10 @@ Partial Class frmMon
     Public WithEvents Label2 As System.Windows.Forms.Label
     Public WithEvents Label_CommStatus As System.Windows.Forms.Label
     Public WithEvents Image3 As System.Windows.Forms.PictureBox
-    Public WithEvents Lablel_BlindSlaveSetting As System.Windows.Forms.Label
+    Public WithEvents Label_BlindSlaveSetting As System.Windows.Forms.Label
     Public WithEvents LabelEthernetProtocol As System.Windows.Forms.Label
     Public WithEvents MonSlbErLbl As System.Windows.Forms.Label
-    Public WithEvents Lablel_BlindPortUnder As System.Windows.Forms.Label
+    Public WithEvents Label_BlindPortUnder As System.Windows.Forms.Label
     Public WithEvents _Label24_1 As System.Windows.Forms.Label
     Public WithEvents Label28 As System.Windows.Forms.Label
     Public WithEvents _Label24_0 As System.Windows.Forms.Label

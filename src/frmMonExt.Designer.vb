@@ -102,10 +102,10 @@ Partial Class frmMon
 		Me.Label2 = New System.Windows.Forms.Label
 		Me.Label_CommStatus = New System.Windows.Forms.Label
 		Me.Image3 = New System.Windows.Forms.PictureBox
-		Me.Lablel_BlindSlaveSetting = New System.Windows.Forms.Label
+		Me.Label_BlindSlaveSetting = New System.Windows.Forms.Label
 		Me.LabelEthernetProtocol = New System.Windows.Forms.Label
 		Me.MonSlbErLbl = New System.Windows.Forms.Label
-		Me.Lablel_BlindPortUnder = New System.Windows.Forms.Label
+		Me.Label_BlindPortUnder = New System.Windows.Forms.Label
 		Me._Label24_1 = New System.Windows.Forms.Label
 		Me.Label28 = New System.Windows.Forms.Label
 		Me._Label24_0 = New System.Windows.Forms.Label

@@ -60,7 +60,7 @@ Module mdlMain
 	''' &amp;H80 dark red.
 	''' </summary>
 	Private Const TOLINE_LATCH_BIT_COLOR As Integer = 0
-	Private Const SLABE_STATUS_BIT_COLOR As Integer = &HC000
+	Private Const SLAVE_STATUS_BIT_COLOR As Integer = &HC000
 	Private Const MONITORING_CONDITION_BIT_COLOR As Integer = &H80
 	
 	'グローバル変数とポーリング変数関連
@@ -359,8 +359,8 @@ Module mdlMain
 		TolUaRXErFl = 0
 		
 		'//  4/12'グローバルでやる下処理が必要//
-		frmMon.Lablel_BlindPortUnder.BackColor = System.Drawing.Color.FromArgb(192, 192, 192)
-		frmMon.Lablel_BlindSlaveSetting.BackColor = System.Drawing.Color.FromArgb(192, 192, 192)
+		frmMon.Label_BlindPortUnder.BackColor = System.Drawing.Color.FromArgb(192, 192, 192)
+		frmMon.Label_BlindSlaveSetting.BackColor = System.Drawing.Color.FromArgb(192, 192, 192)
 		
 		'//影響帯域にビット１が発生するための追加文章  5/12
         frmMon.MonSlbErLbl.Text = frmMon.MonSlbErLbl.Text & vbCrLf & "ビット1：受信フラグエラー" & vbCrLf
@@ -815,7 +815,7 @@ Module mdlMain
                             SdRsdt = SdRsdt And &HFFS
 
                         End If
-                        colorBit1bit4Status = SLABE_STATUS_BIT_COLOR
+                        colorBit1bit4Status = SLAVE_STATUS_BIT_COLOR
                         ' ＯＦＬＭＯＤＥ
                         OFLWordDchg = 0
 
@@ -923,8 +923,8 @@ Module mdlMain
                             frmMon.Label24(1).Visible = True
                             frmMon.Label24(0).Visible = False
 
-                            frmMon.Lablel_BlindPortUnder.Visible = True
-                            frmMon.Lablel_BlindSlaveSetting.Visible = True
+                            frmMon.Label_BlindPortUnder.Visible = True
+                            frmMon.Label_BlindSlaveSetting.Visible = True
 
                             frmMon.PictureBox_IOLEDArray(255).Visible = False
 
@@ -1092,8 +1092,8 @@ Module mdlMain
             frmMon.Label27.Visible = True
             frmMon.Label23.Visible = True
             frmMon.Label12.Visible = True
-            frmMon.Lablel_BlindPortUnder.Visible = False
-            frmMon.Lablel_BlindSlaveSetting.Visible = False
+            frmMon.Label_BlindPortUnder.Visible = False
+            frmMon.Label_BlindSlaveSetting.Visible = False
             ' LED 255 is hidden by view 3, so it is restored here.
             frmMon.PictureBox_IOLEDArray(255).Visible = True
             frmMon.VScroll1.Visible = True
