@@ -52,7 +52,6 @@ Partial Friend Class frmMon
 
     Private Sub Button_Mon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button_Mon.Click
         Dim ii As Short
-        Dim tI As Short
         Dim wkdt As Integer
 
         Call ComConn() 'ｳｨﾝﾄﾞｳ表示に切り替わった場合に 
@@ -118,9 +117,8 @@ Partial Friend Class frmMon
                             End Select
                         End If
                     Next ii
-                    tI = 6
                     ' The send is made once, after all 32 entries are written.
-                    Call OFLUaTX(tI)
+                    Call OFLUaTX(6)
                 Case 1
 
                     'LtBt書込み
@@ -146,8 +144,7 @@ Partial Friend Class frmMon
                             End Select
                         End If
                     Next ii
-                    tI = 7
-                    Call OFLUaTX(tI)
+                    Call OFLUaTX(7)
 
                 Case 2
 
@@ -177,8 +174,7 @@ Partial Friend Class frmMon
                         End If
                     Next ii
 
-                    tI = 11
-                    Call OFLUaTX(tI)
+                    Call OFLUaTX(11)
                 Case 3
 
                     'DiFlg書込み
@@ -187,8 +183,7 @@ Partial Friend Class frmMon
                             ToLnDFlg(ii) = ASC2toByHex(TextBox_HiByteArray(ii).Text) * 256 + ASC2toByHex(TextBox_LoByteArray(ii).Text)
                         End If
                     Next ii
-                    tI = 10
-                    Call OFLUaTX(tI)
+                    Call OFLUaTX(10)
             End Select
         End If
         ' Reached on every path except the early exit above.
