@@ -115,9 +115,8 @@ Partial Friend Class frmEtherPal
 			Exit Sub
 		End If
 		
-		' EthProtSel still holds the protocol saved before this click; it is updated further down.
-		' So the 1 to 40 timeout range applies when either the saved or the newly selected
-		' protocol is index 0, and the 10 to 1000 range only when both are non-zero.
+		' EthPROComb_SelectedIndexChanged has already set EthProtSel to the selected protocol, so
+		' both tests agree: 1 to 40 for index 0 and 10 to 1000 for the other protocol.
 		If EthProtSel = 0 Or EthPROComb.SelectedIndex = 0 Then
 			If CShort(Text3.Text) <= 40 And CShort(Text3.Text) >= 1 Then
 				EthTmout = CShort(Text3.Text)
