@@ -265,8 +265,8 @@ Partial Friend Class frmEtherPal
     Private Sub PLCDvsetBtn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PLCDvsetBtn.Click
         Dim Index As Short = PLCDvsetBtn.GetIndex(eventSender)
 
-        ' The hex box text is copied unchanged. If IsDigit rejects it, the decimal box keeps its
-        ' old value.
+        ' 設定 takes the input box as decimal (DecChgBtn reads it as hex), so the text is copied
+        ' unchanged. If IsDigit rejects it, the decimal box keeps its old value.
         If IsDigit(PLCdvNoHEXText(Index).Text) = True Then
 
             PLCdvNoText(Index).Text = PLCdvNoHEXText(Index).Text
