@@ -950,6 +950,8 @@ Module mdlMain
 
                             '//頻繁に描画更新かかる問題
                             Call DFlgfrmDSP()
+                            ' DFlgfrmDSP runs because the title above is not "ポート"; it sets that
+                            ' title, so the flag title is put back.
                             frmMon.lblInTitle.Text = "監視条件成立フラグ"
 
                         End If
