@@ -86,9 +86,10 @@ Module mdlCom
                         frmAlmDisp.ShowDialog()
                     Else
                         ' This resends the saved frame unchanged; the request stays at the head of
-                        ' the queue and UaPRTmd stays 1, so its reply is waited on.
+                        ' the queue and UaPRTmd stays 1, so its reply is waited on. While the port
+                        ' is closed nothing is sent and the wait simply times out again.
                         RcvStep = 0
-                        frmMon.Com1.Output = UaTXbuf
+                        If frmMon.Com1.PortOpen Then frmMon.Com1.Output = UaTXbuf
                         frmMon.tmrRcvTimeout.Enabled = True
                     End If
 
@@ -254,11 +255,11 @@ Module mdlCom
             uatx = uatx & UaSumCHK(uatx)
         End If
         uatx = uatx & vbCrLf
-        ' UaTXbuf is updated only when the frame is actually sent, and DoCom resends UaTXbuf on a
-        ' retry.
+        ' UaTXbuf keeps this frame even when the port is closed, so that DoCom's retry resends
+        ' this request and not an earlier one.
+        UaTXbuf = uatx
         If frmMon.Com1.PortOpen Then
             frmMon.Com1.Output = uatx
-            UaTXbuf = uatx
         Else
             MsgBox("通信が切断されています" & vbCrLf & "ユニットの接続、サポートツール設定や電源を確認して後、接続して下さい", MsgBoxStyle.OkOnly, "TOLINE Ethernet")
         End If

@@ -85,6 +85,21 @@ Public Class LinkTest
     End Sub
 
     <Fact>
+    Public Sub RetryWaitsForTheClosedPortAndThenSendsItsOwnRequest()
+        OnUi(Sub()
+                 LinkUnit()
+                 Assert.True(Pump(Function() UaTXrq(0) = 0))
+                 Mon.Com1.PortOpen = False
+                 OFLUaTX(15)
+                 Dim Seen As String = WithDialogs(Sub() Pump(Function() TolUaRXTmCo >= 2))
+                 Assert.Contains("通信が切断されています", Seen)
+                 Mon.ComConn()
+                 Assert.True(Pump(Function() UaTXrq(0) = 0))
+                 Assert.NotEmpty(Sent("R029C"))
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub WithoutThePortTheStatusShowsNotConnected()
         OnUi(Sub()
                  ComPortNum = 9
